@@ -1,4 +1,3 @@
-
 Public Class Form1Tests
     Private ReadOnly f As New Form1
 
