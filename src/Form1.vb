@@ -4,22 +4,20 @@ Public Class Form1
     End Sub
 
     Private Sub ProButton_Click(sender As Object, e As EventArgs) Handles ProButton.Click
-        itemrank = RankBox.Value
-        pros = pros & ItemBox.Text & " (" & itemrank & ")" & vbNewLine
-        num = num + 1
-        this = this + itemrank
-        outof = outof + 10
-        ProsLabel.Text = "Pros:" & pros
-        ItemBox.Clear()
+        AddItem(pros, num, this, outof, ProsLabel, "Pros:")
     End Sub
 
     Private Sub ConButton_Click(sender As Object, e As EventArgs) Handles ConButton.Click
+        AddItem(cons, cnum, cthis, coutof, ConsLabel, "Cons:")
+    End Sub
+
+    Private Sub AddItem(ByRef list As String, ByRef count As Integer, ByRef score As Integer, ByRef total As Integer, label As Label, caption As String)
         itemrank = RankBox.Value
-        cons = cons & ItemBox.Text & " (" & itemrank & ")" & vbNewLine
-        cnum = cnum + 1
-        cthis = cthis + itemrank
-        coutof = coutof + 10
-        ConsLabel.Text = "Cons:" & cons
+        list = list & ItemBox.Text & " (" & itemrank & ")" & vbNewLine
+        count = count + 1
+        score = score + itemrank
+        total = total + 10
+        label.Text = caption & list
         ItemBox.Clear()
     End Sub
 
